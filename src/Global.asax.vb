@@ -8,6 +8,11 @@ Partial Public Class [Global]
 
 #Region " Component Designer Generated Code "
 
+    'This call is required by the Component Designer.
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+
+    End Sub
+
     ''' <summary>
     ''' ASP.NET may create several application instances for concurrent requests, so this
     ''' constructor can run more than once.
